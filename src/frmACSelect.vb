@@ -175,8 +175,7 @@ Public Class frmACSelect
             lblUnitOfWeight.Text = UNITOFWEIGHT
             lblArmUnits.Text = ARMUNITS
         End If
-        ' The AW139 blocks use Kgs and metres and never set FUELARM. FUELARM keeps whatever an
-        ' earlier S76 selection left in it, or its starting value.
+        ' The AW139 blocks use Kgs and metres.
         If ACREG = "G-CHCP" Then
             UNITOFWEIGHT = "Kgs"
             ACTYPE = "AW139"
@@ -192,6 +191,7 @@ Public Class frmACSelect
             MIDDLEROWARM = 4.789
             REARROWARM = 5.6
             BAGGAGEBAYARM = 7.7
+            FUELARM = 5.8
 
             lblACType.Text = ACTYPE
             lblUnitOfWeight.Text = UNITOFWEIGHT
@@ -212,6 +212,7 @@ Public Class frmACSelect
             MIDDLEROWARM = 4.789
             REARROWARM = 5.6
             BAGGAGEBAYARM = 7.7
+            FUELARM = 5.8
 
             lblACType.Text = ACTYPE
             lblUnitOfWeight.Text = UNITOFWEIGHT
@@ -234,6 +235,7 @@ Public Class frmACSelect
             MIDDLEROWARM = 4.789
             REARROWARM = 5.6
             BAGGAGEBAYARM = 7.7
+            FUELARM = 5.8
 
             lblACType.Text = ACTYPE
             lblUnitOfWeight.Text = UNITOFWEIGHT
@@ -254,6 +256,7 @@ Public Class frmACSelect
             MIDDLEROWARM = 4.789
             REARROWARM = 5.6
             BAGGAGEBAYARM = 7.7
+            FUELARM = 5.8
 
             lblACType.Text = ACTYPE
             lblUnitOfWeight.Text = UNITOFWEIGHT
@@ -274,6 +277,7 @@ Public Class frmACSelect
             MIDDLEROWARM = 4.789
             REARROWARM = 5.6
             BAGGAGEBAYARM = 7.7
+            FUELARM = 5.8
 
             lblACType.Text = ACTYPE
             lblUnitOfWeight.Text = UNITOFWEIGHT
@@ -295,6 +299,7 @@ Public Class frmACSelect
             MIDDLEROWARM = 4.789
             REARROWARM = 5.6
             BAGGAGEBAYARM = 7.7
+            FUELARM = 5.8
 
             lblACType.Text = ACTYPE
             lblUnitOfWeight.Text = UNITOFWEIGHT

@@ -111,7 +111,7 @@ Public Class frmEnterPaxWeightAW139
         ' leads to baggage entry.
         If PAXNUMBER = 0 And PAXWEIGHT > 0 Then
             PAXCHECK = "You have entered a passenger weight with zero passengers selected in the drop-down box. Please try again"
-            RESPONSE = MsgBoxStyle.OK + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
+            RESPONSE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
             PAXCHECKID = "No PAX entered with weight above zero!"
 
             PAXRESPONSE = MsgBox(PAXCHECK, RESPONSE, PAXCHECKID)
@@ -130,7 +130,7 @@ Public Class frmEnterPaxWeightAW139
             ' The weight range 40 to 2000 is checked only when there are passengers.
             If PAXNUMBER > 0 AndAlso (PAXWEIGHT < 40 Or PAXWEIGHT > 2000) Then
                 PAXCHECK = "The total passenger weight seems wrong. Please enter the total passenger weight again."
-                RESPONSE = MsgBoxStyle.OK + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
+                RESPONSE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
                 PAXCHECKID = "PAX weight error!"
                 PAXRESPONSE = MsgBox(PAXCHECK, RESPONSE, PAXCHECKID)
 

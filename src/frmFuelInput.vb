@@ -79,6 +79,34 @@ Public Class frmFuelInput
         txtFuel.Text = ""
     End Sub
 
+    Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If txtFuel.Text = "" Then
+            MsgBox("No fuel weight entered! Please enter the fuel weight now.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Missing fuel weight!")
+            Exit Sub
+        End If
+        FUELWEIGHT = Val(txtFuel.Text)
+        frmResults.SHOWRESULTS()
+        Me.Hide()
+        frmResults.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Tries each whole fuel weight down from the most that MAXWEIGHT leaves room for, and puts the
+    ''' first that keeps the weight and C of G within limits into the fuel box.
+    ''' </summary>
+    Private Sub cmdMaxFuel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim FUEL As Integer
+        For FUEL = MAXWEIGHT - (APSWEIGHT + PILOTWEIGHT + BALLAST + FRONTROWWEIGHT + MIDDLEROWWEIGHT + REARROWWEIGHT + BAGGAGEBAYWEIGHT) To 0 Step -1
+            FUELWEIGHT = FUEL
+            If frmResults.CALCULATE() = "" Then
+                txtFuel.Text = FUEL
+                Exit Sub
+            End If
+        Next
+        FUELWEIGHT = 0
+        MsgBox("No fuel weight keeps this load within the weight and C of G limits.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "No fuel possible!")
+    End Sub
+
     Private Sub cmdQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Hide()
         frmIntro.Close()

@@ -108,7 +108,7 @@ Public Class frmPaxDistributionAW139
 
         PAXWEIGHT = Val(txtTotalWeight.Text)
         PAXNOFR = Val(cmbFRNo.Text)
-        PAXNORR = Val(cmbMRNo.Text)
+        PAXNOMR = Val(cmbMRNo.Text)
         PAXNORR = Val(cmbRRNo.Text)
 
         txtFRWeight.Text = FRWEIGHT
@@ -241,7 +241,7 @@ Public Class frmPaxDistributionAW139
                 PAXNUMBER = MaxPAX
                 PAXWEIGHT = Val(txtTotalWeight.Text)
                 PAXNOFR = Val(cmbFRNo.Text)
-                PAXNORR = Val(cmbMRNo.Text)
+                PAXNOMR = Val(cmbMRNo.Text)
                 PAXNORR = Val(cmbRRNo.Text)
             End If
 
@@ -250,7 +250,7 @@ Public Class frmPaxDistributionAW139
         PAXWEIGHT = Val(txtTotalWeight.Text)
 
         PAXNOFR = Val(cmbFRNo.Text)
-        PAXNORR = Val(cmbMRNo.Text)
+        PAXNOMR = Val(cmbMRNo.Text)
         PAXNORR = Val(cmbRRNo.Text)
 
         txtFRWeight.Text = FRWEIGHT

@@ -156,7 +156,7 @@ Public Class frmPaxDistributionS76
         PAXWEIGHT = Val(txtTotalWeight.Text)
 
         PAXNOFR = Val(cmbFRNo.Text)
-        PAXNORR = Val(cmbMRNo.Text)
+        PAXNOMR = Val(cmbMRNo.Text)
         PAXNORR = Val(cmbRRNo.Text)
 
         ' The Single values turn into text by implicit conversion, so any fraction in PAXWEIGHT
@@ -331,14 +331,14 @@ Public Class frmPaxDistributionS76
                 PAXNUMBER = Total
                 PAXWEIGHT = Val(txtTotalWeight.Text)
                 PAXNOFR = Val(cmbFRNo.Text)
-                PAXNORR = Val(cmbMRNo.Text)
+                PAXNOMR = Val(cmbMRNo.Text)
                 PAXNORR = Val(cmbRRNo.Text)
             End If
         End If
         PAXWEIGHT = Val(txtTotalWeight.Text)
 
         PAXNOFR = Val(cmbFRNo.Text)
-        PAXNORR = Val(cmbMRNo.Text)
+        PAXNOMR = Val(cmbMRNo.Text)
         PAXNORR = Val(cmbRRNo.Text)
 
         txtFRWeight.Text = FRWT

@@ -5,6 +5,83 @@ Partial Public Class frmResults
         AddHandler cmbBallast.SelectedIndexChanged, AddressOf cmbBallast_SelectedIndexChanged
     End Sub
 
+    ''' <summary>
+    ''' Forward and aft C of G limits of the selected type, and the C of G, set by CALCULATE.
+    ''' </summary>
+    Private FWDLIMIT As Single
+    Private AFTLIMIT As Single
+    Private CG As Single
+
+    ''' <summary>
+    ''' Works out every moment, TOTALWEIGHT, TOTALMOMENT and the C of G from the loads held in
+    ''' Module1. Returns the limit that the load breaks, or "" when it is within limits.
+    ''' </summary>
+    Public Function CALCULATE() As String
+        If ACTYPE = "AW139" Then
+            FWDLIMIT = 5.05
+            AFTLIMIT = 5.55
+        Else
+            FWDLIMIT = 195.0
+            AFTLIMIT = 208.0
+        End If
+
+        ' Ballast sits on the pilot row.
+        APSMOMENT = APSWEIGHT * APSARM
+        PILOTMOMENT = (PILOTWEIGHT + BALLAST) * PILOTARM
+        FRONTROWMOMENT = FRONTROWWEIGHT * FRONTROWARM
+        MIDDLEROWMOMENT = MIDDLEROWWEIGHT * MIDDLEROWARM
+        REARROWMOMENT = REARROWWEIGHT * REARROWARM
+        BAGGAGEBAYMOMENT = BAGGAGEBAYWEIGHT * BAGGAGEBAYARM
+        FUELMOMENT = FUELWEIGHT * FUELARM
+
+        TOTALWEIGHT = APSWEIGHT + PILOTWEIGHT + BALLAST + FRONTROWWEIGHT + MIDDLEROWWEIGHT + REARROWWEIGHT + BAGGAGEBAYWEIGHT + FUELWEIGHT
+        TOTALMOMENT = APSMOMENT + PILOTMOMENT + FRONTROWMOMENT + MIDDLEROWMOMENT + REARROWMOMENT + BAGGAGEBAYMOMENT + FUELMOMENT
+        CG = TOTALMOMENT / TOTALWEIGHT
+
+        If TOTALWEIGHT > MAXWEIGHT Then Return "Over max weight"
+        If TOTALWEIGHT < MINWEIGHT Then Return "Below min weight"
+        If CG < FWDLIMIT Then Return "Forward of limit"
+        If CG > AFTLIMIT Then Return "Aft of limit"
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Works out the load with CALCULATE and shows it, green within limits and red otherwise.
+    ''' </summary>
+    Public Sub SHOWRESULTS()
+        Dim BROKEN As String = CALCULATE()
+
+        lblPilots.Text = PILOTWEIGHT + BALLAST
+        lblPAX.Text = FRONTROWWEIGHT + MIDDLEROWWEIGHT + REARROWWEIGHT - CARGOINCABIN
+        lblCabinBagsFreight.Text = CARGOINCABIN
+        lblCargoHold.Text = BAGGAGEBAYWEIGHT
+        lblFuel.Text = FUELWEIGHT
+        lblTotalWeight.Text = TOTALWEIGHT
+        lblUnitOfWeight.Text = UNITOFWEIGHT
+        lblCurrentAircraft.Text = "Current aircraft is: " & ACREG
+        lblFwdLimit.Text = FWDLIMIT
+        lblAftLimit.Text = AFTLIMIT
+        lblCG.Text = Format(CG, "0.00") & " " & ARMUNITS
+
+        If BROKEN = "" Then
+            lblLimitsNotice.Text = "Within limits"
+            pnlResults.BackColor = Color.Lime
+        Else
+            lblLimitsNotice.Text = BROKEN
+            pnlResults.BackColor = Color.Red
+        End If
+        lblLimitsNotice.BackColor = pnlResults.BackColor
+        lblCG.BackColor = pnlResults.BackColor
+
+        ' The bar runs from the forward limit (0) to the aft limit (100).
+        prgBar.Value = Math.Max(0, Math.Min(100, (CG - FWDLIMIT) / (AFTLIMIT - FWDLIMIT) * 100))
+    End Sub
+
+    Private Sub cmbBallast_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        BALLAST = Val(cmbBallast.Text)
+        SHOWRESULTS()
+    End Sub
+
     Private Sub cmdQuit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQuit.Click
         Me.Hide()
         frmIntro.Close()
