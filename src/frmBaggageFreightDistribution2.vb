@@ -381,13 +381,6 @@ Public Class frmBaggageFreightDistribution2
     End Sub
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
-        ' The cabin total covers the three rows only; the hold weight is kept apart in
-        ' BAGGAGEBAYWEIGHT.
-        CARGOINCABIN = Val(txtFR.Text) + Val(txtMR.Text) + Val(txtRR.Text)
-        FRONTROWWEIGHT = FRONTROWWEIGHT + Val(txtFR.Text)
-        MIDDLEROWWEIGHT = MIDDLEROWWEIGHT + Val(txtMR.Text)
-        REARROWWEIGHT = REARROWWEIGHT + Val(txtRR.Text)
-        BAGGAGEBAYWEIGHT = BAGGAGEBAYWEIGHT + Val(txtHold.Text)
 
         Dim RESULT1 As MsgBoxResult
         Dim RESULT2 As MsgBoxResult
@@ -516,6 +509,14 @@ Public Class frmBaggageFreightDistribution2
                 REDUCEDCARGO = CARGO
                 lblTotalUnallocated.Text = REDUCEDCARGO
             Else
+                ' Added only once every weight is allocated, so a refused press adds nothing. The
+                ' cabin total covers the three rows only; the hold weight is kept apart in
+                ' BAGGAGEBAYWEIGHT.
+                CARGOINCABIN = Val(txtFR.Text) + Val(txtMR.Text) + Val(txtRR.Text)
+                FRONTROWWEIGHT = FRONTROWWEIGHT + Val(txtFR.Text)
+                MIDDLEROWWEIGHT = MIDDLEROWWEIGHT + Val(txtMR.Text)
+                REARROWWEIGHT = REARROWWEIGHT + Val(txtRR.Text)
+                BAGGAGEBAYWEIGHT = BAGGAGEBAYWEIGHT + Val(txtHold.Text)
                 ' The fuel screen shows the same weight unit, so it is set before that form is
                 ' shown.
                 frmFuelInput.lblWeightUnits.Text = UNITOFWEIGHT
