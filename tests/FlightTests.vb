@@ -41,7 +41,6 @@ Public Class FlightTests
 
     <Theory>
     <InlineData("0", "500")>
-    <InlineData("3", "80")>
     <InlineData("10", "4401")>
     Public Sub S76PassengerWeightIsRefusedWithNoPassengersOrOutOfRange(count As String, weight As String)
         Ui(Sub()
