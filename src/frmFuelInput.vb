@@ -96,14 +96,15 @@ Public Class frmFuelInput
     ''' </summary>
     Private Sub cmdMaxFuel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim FUEL As Integer
-        For FUEL = MAXWEIGHT - (APSWEIGHT + PILOTWEIGHT + BALLAST + FRONTROWWEIGHT + MIDDLEROWWEIGHT + REARROWWEIGHT + BAGGAGEBAYWEIGHT) To 0 Step -1
+        FUELWEIGHT = 0
+        frmResults.CALCULATE()
+        For FUEL = MAXWEIGHT - TOTALWEIGHT To 0 Step -1
             FUELWEIGHT = FUEL
             If frmResults.CALCULATE() = "" Then
                 txtFuel.Text = FUEL
                 Exit Sub
             End If
         Next
-        FUELWEIGHT = 0
         MsgBox("No fuel weight keeps this load within the weight and C of G limits.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "No fuel possible!")
     End Sub
 
