@@ -48,7 +48,7 @@ Module Module1
     Public PAXNOTOTAL As Integer
     Public PAXWEIGHTTOTAL As Integer
 
-    Public APSMOMENT As VariantType
+    Public APSMOMENT As Single
     ''' <summary>
     ''' Each moment is a weight times its arm; for example, 180 at an arm of 2.5 gives 450.
     ''' </summary>

@@ -95,8 +95,9 @@ Public Class frmACManualWeight
 
 
         ' The arm ranges differ by type: 170 to 250 for the S76 types and 4 to 6 for the AW139.
-        ' Numbers valid for one type fail for the other.
-        If ((ACTYPE = "S76A+" Or ACTYPE = "S76C") AndAlso (Val(txtArm.Text) < 170 Or Val(txtArm.Text) > 250)) Then
+        ' Numbers valid for one type fail for the other. An empty arm is left to the missing-arm
+        ' check below.
+        If ((ACTYPE = "S76A+" Or ACTYPE = "S76C") AndAlso txtArm.Text <> "" AndAlso (Val(txtArm.Text) < 170 Or Val(txtArm.Text) > 250)) Then
             strMessageStringARM2 = "The arm you have entered seems wrong for an S76! Please re-enter the arm now."
             strStyleARM2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             strTitleARM2 = "Aircraft arm error!"
@@ -111,7 +112,7 @@ Public Class frmACManualWeight
             End If
         End If
 
-        If (ACTYPE = "AW139" AndAlso (Val(txtArm.Text) < 4 Or Val(txtArm.Text) > 6)) Then
+        If (ACTYPE = "AW139" AndAlso txtArm.Text <> "" AndAlso (Val(txtArm.Text) < 4 Or Val(txtArm.Text) > 6)) Then
             strMessageStringARM2 = "The arm you have entered seems wrong for An AW139! Please re-enter the arm now."
             strStyleARM2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             strTitleARM2 = "Aircraft arm error!"

@@ -8,9 +8,10 @@ Public Class frmACSelect
     End Sub
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
-        ' vbExclamation alone shows only an OK button, so this test always ends the click without
-        ' leaving the form.
-        If cmbACSelect.Text = "__Select__" Then
+        ' The list has no placeholder item, so nothing chosen leaves the text empty. vbExclamation
+        ' alone shows only an OK button, so this test always ends the click without leaving the
+        ' form.
+        If cmbACSelect.Text = "" Then
             Dim ret As MsgBoxResult = MsgBox("No aircraft selected! Please select an aircraft now.", vbExclamation, "No aircraft selected!")
             If ret = vbOK Then
                 Exit Sub

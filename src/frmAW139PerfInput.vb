@@ -151,10 +151,10 @@ Public Class frmAW139PerfInput
         ' converted back to Double. Across the accepted QFE range the result lies between 11 (at
         ' 944) and 18 (at 1060).
         TotalISAC = Format(15 - (PressureAlt * 0.0019812), "####")
-        ' Rejects a temperature more than 37 above the rounded value just computed. At QFE 944
-        ' that value is 11, so anything above 48 is refused. At QFE 1013 the limit is 52, which
+        ' Rejects a temperature more than 35 above the rounded value just computed. At QFE 944
+        ' that value is 11, so anything above 46 is refused. At QFE 1013 the limit is 50, which
         ' the 50 check has already covered.
-        If ACTUAL_TEMP_C > TotalISAC + 37 And ERROR_COUNT <> 1 Then
+        If ACTUAL_TEMP_C > TotalISAC + 35 And ERROR_COUNT <> 1 Then
             ACTUAL_WIND_SPEED = 0
             Dim TisaMsg = "The temperature and Platform QFE combination are such that the AW139 operating temperature limitation of ISA + 35 degrees C will been exceeded. The flight cannot proceed under such conditions."
             Dim TisaBox = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
@@ -1437,10 +1437,13 @@ Public Class frmAW139PerfInput
     End Sub
 
     ''' <summary>
-    ''' Focusing the wind box leaves TEXTFOCUS unchanged. Keypad digits reach this box only after
-    ''' its CLR button sets "WINDSPEED".
+    ''' Focusing the wind box points the keypad at it, as its CLR button does, without emptying it.
     ''' </summary>
     Private Sub txtOSWindSpeed_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOSWindSpeed.GotFocus
+        txtOSWindSpeed.BackColor = Color.LightGreen
+        txtOSTemp.BackColor = Color.White
+        txtOSQFE.BackColor = Color.White
+        TEXTFOCUS = "WINDSPEED"
     End Sub
 
     Private Sub txtOSTemp_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOSTemp.GotFocus

@@ -42,8 +42,8 @@ Public Class frmAW139PerfResults
         frmBaggageWeightEntry.txtBaggageWeight.BackColor = System.Drawing.Color.White
         frmBaggageWeightEntry.txtFreightWeight.BackColor = System.Drawing.Color.White
 
-        frmBaggageFreightDistribution2.Text = ""
-        frmBaggageFreightDistribution2.BackColor = System.Drawing.Color.White
+        frmBaggageFreightDistribution2.txtFR.Text = ""
+        frmBaggageFreightDistribution2.txtFR.BackColor = System.Drawing.Color.White
         frmBaggageFreightDistribution2.txtMR.Text = ""
         frmBaggageFreightDistribution2.txtMR.BackColor = System.Drawing.Color.White
         frmBaggageFreightDistribution2.txtRR.Text = ""
@@ -62,7 +62,7 @@ Public Class frmAW139PerfResults
         frmFuelInput.txtFuel.Text = ""
 
         frmS76CPerfInput.txtOSWindSpeed.Text = ""
-        frmS76CPerfInput.txtOSWindSpeed.Text = ""
+        frmS76CPerfInput.txtOSQFE.Text = ""
         frmS76CPerfInput.txtOSTemp.Value = 0
 
         ' Zeroing the module totals keeps the next calculation from adding to the previous loads.

@@ -50,9 +50,10 @@ Public Class frmBaggageFreightDistribution2
     End Sub
     Private Sub txtFR_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFR.GotFocus
         ' Val reads only the leading number, so the unit text after it is ignored. The box entered
-        ' next subtracts from the amount left at this moment, not from CARGO. For example, if the
-        ' label shows "250 kg", REDUCEDCARGO becomes 250.
-        REDUCEDCARGO = Val(lblTotalUnallocated.Text)
+        ' next subtracts from the amount left at this moment plus its own weight, not from CARGO,
+        ' so its digits are not taken twice. For example, if the label shows "250 kg" and the
+        ' box holds "12", REDUCEDCARGO becomes 262.
+        REDUCEDCARGO = Val(lblTotalUnallocated.Text) + Val(txtFR.Text)
         txtFR.BackColor = Color.LightGreen
         txtMR.BackColor = Color.White
         txtRR.BackColor = Color.White
@@ -63,7 +64,7 @@ Public Class frmBaggageFreightDistribution2
 
     End Sub
     Private Sub txtMR_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMR.GotFocus
-        REDUCEDCARGO = Val(lblTotalUnallocated.Text)
+        REDUCEDCARGO = Val(lblTotalUnallocated.Text) + Val(txtMR.Text)
         txtMR.BackColor = Color.LightGreen
         txtFR.BackColor = Color.White
         txtRR.BackColor = Color.White
@@ -71,7 +72,7 @@ Public Class frmBaggageFreightDistribution2
         TEXTFOCUS = "MIDDLEROW"
     End Sub
     Private Sub txtRR_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRR.GotFocus
-        REDUCEDCARGO = Val(lblTotalUnallocated.Text)
+        REDUCEDCARGO = Val(lblTotalUnallocated.Text) + Val(txtRR.Text)
         txtRR.BackColor = Color.LightGreen
         txtFR.BackColor = Color.White
         txtMR.BackColor = Color.White
@@ -79,7 +80,7 @@ Public Class frmBaggageFreightDistribution2
         TEXTFOCUS = "REARROW"
     End Sub
     Private Sub txtHold_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHold.GotFocus
-        REDUCEDCARGO = Val(lblTotalUnallocated.Text)
+        REDUCEDCARGO = Val(lblTotalUnallocated.Text) + Val(txtHold.Text)
         txtMR.BackColor = Color.White
         txtFR.BackColor = Color.White
         txtRR.BackColor = Color.White
@@ -526,7 +527,7 @@ Public Class frmBaggageFreightDistribution2
         End If
     End Sub
 
-    Private Sub lblTotalUnallocated_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblTotalUnallocated.ParentChanged
+    Private Sub lblTotalUnallocated_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblTotalUnallocated.TextChanged
         ' Only turns the text red; nothing here sets it back to the earlier colour.
         If Val(lblTotalUnallocated.Text) < 0 Then
             lblTotalUnallocated.ForeColor = Color.Red

@@ -127,6 +127,15 @@ Public Class frmEnterPaxWeightAW139
         ' whatever values they already held.
         If ACTYPE = "AW139" Then
 
+            ' The rows hold four seats each, so 12 is the most that can be placed.
+            If PAXNUMBER > 12 Then
+                PAXCHECK = "There are only 12 passenger seats. Please select the number of passengers again."
+                RESPONSE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
+                PAXCHECKID = "PAX number error!"
+                PAXRESPONSE = MsgBox(PAXCHECK, RESPONSE, PAXCHECKID)
+                Exit Sub
+            End If
+
             ' The weight range 40 to 2000 is checked only when there are passengers.
             If PAXNUMBER > 0 AndAlso (PAXWEIGHT < 40 Or PAXWEIGHT > 2000) Then
                 PAXCHECK = "The total passenger weight seems wrong. Please enter the total passenger weight again."
@@ -146,9 +155,7 @@ Public Class frmEnterPaxWeightAW139
                 PAXWEIGHTUNIFORM = Int(PAXWEIGHT / PAXNUMBER)
                 PAXWEIGHTMODULUS = Int(PAXWEIGHT - (PAXWEIGHTUNIFORM * PAXNUMBER))
             End If
-            ' Rows fill front first, up to four seats each, then middle, then rear, so 12 is the
-            ' most that can be placed. A count above 12 matches no branch and leaves the row
-            ' figures unchanged.
+            ' Rows fill front first, up to four seats each, then middle, then rear.
             If PAXNUMBER = 0 Then
                 PAXNOFR = 0
                 PAXWEIGHTFR = 0
@@ -304,8 +311,8 @@ Public Class frmEnterPaxWeightAW139
         ' Routing depends on the shared totals, not on the input just read. For a non-AW139 type,
         ' these are whatever values were left from earlier.
         If PAXWEIGHTTOTAL = 0 And PAXNOTOTAL = 0 Then
-            frmBaggageWeightEntry.txtBaggageWeight.Focus()
             frmBaggageWeightEntry.Show()
+            frmBaggageWeightEntry.txtBaggageWeight.Focus()
         Else
             frmPaxDistributionAW139.Show()
         End If

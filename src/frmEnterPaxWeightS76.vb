@@ -32,6 +32,12 @@ Public Class frmEnterPaxWeightS76
 
         If ACTYPE = "S76A+" Or ACTYPE = "S76C" Then
 
+            ' The rows hold 3, 3 and 4 seats, so 10 is the most that can be placed.
+            If PAXNUMBER > 10 Then
+                MsgBox("There are only 10 passenger seats. Please select the number of passengers again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, "PAX number error!")
+                Exit Sub
+            End If
+
             ' The weight range 90 to 4400 lbs is checked only when there are passengers.
             If PAXNUMBER > 0 AndAlso (PAXWEIGHT < 90 Or PAXWEIGHT > 4400) Then
                 MsgBox("The total passenger weight seems wrong. Please enter the total passenger weight again.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1, "PAX weight error!")
@@ -68,8 +74,8 @@ Public Class frmEnterPaxWeightS76
         frmBaggageWeightEntry.lblWeightUnits.Text = UNITOFWEIGHT
         frmBaggageWeightEntry.lblWeightUnits2.Text = UNITOFWEIGHT
         If PAXWEIGHTTOTAL = 0 And PAXNOTOTAL = 0 Then
-            frmBaggageWeightEntry.txtBaggageWeight.Focus()
             frmBaggageWeightEntry.Show()
+            frmBaggageWeightEntry.txtBaggageWeight.Focus()
         Else
             frmPaxDistributionS76.Show()
         End If

@@ -106,7 +106,7 @@ Public Class frmPaxDistributionAW139
 
         End If
 
-        PAXWEIGHT = Val(txtTotalWeight.Text)
+        If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
         PAXNOFR = Val(cmbFRNo.Text)
         PAXNOMR = Val(cmbMRNo.Text)
         PAXNORR = Val(cmbRRNo.Text)
@@ -154,8 +154,8 @@ Public Class frmPaxDistributionAW139
         frmBaggageWeightEntry.lblWeightUnits.Text = UNITOFWEIGHT
         frmBaggageWeightEntry.lblWeightUnits2.Text = UNITOFWEIGHT
 
-        frmBaggageWeightEntry.txtBaggageWeight.Focus()
         frmBaggageWeightEntry.Show()
+        frmBaggageWeightEntry.txtBaggageWeight.Focus()
 
     End Sub
 
@@ -239,7 +239,7 @@ Public Class frmPaxDistributionAW139
                 Exit Sub
             Else
                 PAXNUMBER = MaxPAX
-                PAXWEIGHT = Val(txtTotalWeight.Text)
+                If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
                 PAXNOFR = Val(cmbFRNo.Text)
                 PAXNOMR = Val(cmbMRNo.Text)
                 PAXNORR = Val(cmbRRNo.Text)
@@ -247,7 +247,7 @@ Public Class frmPaxDistributionAW139
 
         End If
 
-        PAXWEIGHT = Val(txtTotalWeight.Text)
+        If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
 
         PAXNOFR = Val(cmbFRNo.Text)
         PAXNOMR = Val(cmbMRNo.Text)

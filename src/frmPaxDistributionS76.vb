@@ -152,8 +152,9 @@ Public Class frmPaxDistributionS76
             End If
         End If
         ' This reads the total shown by the last Update or earlier visit, before it is replaced
-        ' with v_total further down.
-        PAXWEIGHT = Val(txtTotalWeight.Text)
+        ' with v_total further down. The 0 shown after an Update with every row empty is not
+        ' read, so the entered weight is kept.
+        If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
 
         PAXNOFR = Val(cmbFRNo.Text)
         PAXNOMR = Val(cmbMRNo.Text)
@@ -201,8 +202,8 @@ Public Class frmPaxDistributionS76
         Me.Hide()
         frmBaggageWeightEntry.lblWeightUnits.Text = UNITOFWEIGHT
         frmBaggageWeightEntry.lblWeightUnits2.Text = UNITOFWEIGHT
-        frmBaggageWeightEntry.txtBaggageWeight.Focus()
         frmBaggageWeightEntry.Show()
+        frmBaggageWeightEntry.txtBaggageWeight.Focus()
 
     End Sub
 
@@ -329,13 +330,13 @@ Public Class frmPaxDistributionS76
                 Exit Sub
             Else
                 PAXNUMBER = Total
-                PAXWEIGHT = Val(txtTotalWeight.Text)
+                If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
                 PAXNOFR = Val(cmbFRNo.Text)
                 PAXNOMR = Val(cmbMRNo.Text)
                 PAXNORR = Val(cmbRRNo.Text)
             End If
         End If
-        PAXWEIGHT = Val(txtTotalWeight.Text)
+        If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
 
         PAXNOFR = Val(cmbFRNo.Text)
         PAXNOMR = Val(cmbMRNo.Text)

@@ -9,6 +9,8 @@ Public Class frmReset
         frmEnterPaxWeightS76.Activate()
         frmEnterPaxWeightAW139.Refresh()
         frmEnterPaxWeightS76.Refresh()
+        frmEnterPaxWeightAW139.cmbPaxNumber.Text = 0
+        frmEnterPaxWeightS76.cmbPaxNumber.Text = 0
         frmEnterPaxWeightAW139.cmbPaxNumber.DisplayMember = 0
         frmEnterPaxWeightS76.cmbPaxNumber.DisplayMember = 0
         frmEnterPaxWeightAW139.txtWeight.Text = ""
@@ -33,8 +35,8 @@ Public Class frmReset
         frmBaggageWeightEntry.txtBaggageWeight.BackColor = Color.White
         frmBaggageWeightEntry.txtFreightWeight.BackColor = Color.White
 
-        frmBaggageFreightDistribution2.Text = ""
-        frmBaggageFreightDistribution2.BackColor = Color.White
+        frmBaggageFreightDistribution2.txtFR.Text = ""
+        frmBaggageFreightDistribution2.txtFR.BackColor = Color.White
         frmBaggageFreightDistribution2.txtMR.Text = ""
         frmBaggageFreightDistribution2.txtMR.BackColor = Color.White
         frmBaggageFreightDistribution2.txtRR.Text = ""

@@ -135,8 +135,8 @@ Partial Public Class frmResults
         frmBaggageWeightEntry.txtFreightWeight.BackColor = Color.White
 
         'clear full version form
-        frmBaggageFreightDistribution2.Text = ""
-        frmBaggageFreightDistribution2.BackColor = Color.White
+        frmBaggageFreightDistribution2.txtFR.Text = ""
+        frmBaggageFreightDistribution2.txtFR.BackColor = Color.White
 
         frmBaggageFreightDistribution2.txtMR.Text = ""
         frmBaggageFreightDistribution2.txtMR.BackColor = Color.White

@@ -228,7 +228,7 @@ Public Class frmS76CPerfInput
         'Check if the platform QFE and temperature will give a density altitude
         'less than 2000' as this program only provides performance figures up to
         'a density altitude of 2000'
-        PAlt3 = Format(145366 * (1 - (17.326 * PAltInkHg / TDegFTemp) ^ 0.235), "#####")
+        PAlt3 = Format(145366 * (1 - (17.326 * PAltInkHg / TDegFTemp) ^ 0.235), "####0")
 
         ' The weight tables stop at 2000 ft, which is why this is the upper limit. There is no
         ' lower limit: a density altitude below -1900 ft is extrapolated from the first two rows.
@@ -536,8 +536,8 @@ Public Class frmS76CPerfInput
 
         ' Setup arrays
 
-        If OSWindSpeed > 30 Then OSWindSpeed2 = 30
-        If OSWindSpeed < 0 Then OSWindSpeed2 = 0
+        If OSWindSpeed > 30 Then OSWindSpeed = 30
+        If OSWindSpeed < 0 Then OSWindSpeed = 0
 
         ' Each wind band fills HGE15 with the table for its lower wind bound and HGE25 with the
         ' table for its upper bound. It also sets OSWSOffset to the knots above the lower bound
@@ -1370,7 +1370,7 @@ Public Class frmS76CPerfInput
 
         'Check whether APS setting is feasible; i.e. will it result in more than 8,126lbs,
         'the minimum aircraft weight possible?
-        If HOGE5Hoffset < 8126 Then
+        If HOGE5Hoffset < 8126 And ErrDisp <> 1 Then
             inputMsg = "The Pressure Altitude and temperature results in a maximum 'Hover Out Of Ground Effect with 5% Thrust Margin' weight that is below the minimum APS weight of 8126lbs. Flight is not possible."
             styleMsg = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             titleMsg = "APS weight too low!"
@@ -1384,7 +1384,7 @@ Public Class frmS76CPerfInput
         End If
         'Check whether APS setting is feasible; i.e. will it result in more than the
         'aircraft's Zero Fuel Weight, the minimum weight possible?
-        If HOGE5Hoffset < ACZFW Then
+        If HOGE5Hoffset < ACZFW And ErrDisp <> 1 Then
             inputMsg = "The Pressure Altitude and temperature results in a maximum 'Hover Out Of Ground Effect with 5% Thrust Margin' weight that is less than the aircraft zero fuel weight of " & ACZFW & "lbs. Flight is not possible."
             styleMsg = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             titleMsg = "APS weight too low!"
@@ -1444,8 +1444,8 @@ ContinueFrmS76CPerfInput10:
     End Sub
 
     ''' <summary>
-    ''' Clears the wind box and routes keypad digits to it. No other handler shown sets TEXTFOCUS to
-    ''' WINDSPEED.
+    ''' Clears the wind box and routes keypad digits to it; the wind box's GotFocus routes them there
+    ''' as well.
     ''' </summary>
     Private Sub clrWindSpeed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clrWindSpeed.Click
 
@@ -1472,6 +1472,12 @@ ContinueFrmS76CPerfInput10:
     End Sub
 
     Private Sub txtOSWindSpeed_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOSWindSpeed.GotFocus
+
+        txtOSWindSpeed.BackColor = Color.LightGreen
+        txtOSTemp.BackColor = Color.White
+        txtOSQFE.BackColor = Color.White
+        TEXTFOCUS = "WINDSPEED"
+
     End Sub
 
     ''' <summary>

@@ -35,8 +35,8 @@ Public Class frmS76CPerfResults
         frmBaggageWeightEntry.txtBaggageWeight.BackColor = Color.White
         frmBaggageWeightEntry.txtFreightWeight.BackColor = Color.White
 
-        frmBaggageFreightDistribution2.Text = ""
-        frmBaggageFreightDistribution2.BackColor = Color.White
+        frmBaggageFreightDistribution2.txtFR.Text = ""
+        frmBaggageFreightDistribution2.txtFR.BackColor = Color.White
 
         frmBaggageFreightDistribution2.txtMR.Text = ""
         frmBaggageFreightDistribution2.txtMR.BackColor = Color.White
@@ -54,7 +54,7 @@ Public Class frmS76CPerfResults
         frmFuelInput.txtFuel.Text = ""
 
         frmS76CPerfInput.txtOSWindSpeed.Text = ""
-        frmS76CPerfInput.txtOSWindSpeed.Text = ""
+        frmS76CPerfInput.txtOSQFE.Text = ""
         frmS76CPerfInput.txtOSTemp.Value = 0
 
         ' These totals are shared between screens and are zeroed so the next calculation does not

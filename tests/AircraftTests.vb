@@ -11,13 +11,13 @@ Public Class AircraftTests
     End Sub
 
     <Fact>
-    Public Sub NextWithNothingSelectedGoesOnWithoutAMessage()
+    Public Sub NextWithNothingSelectedAsksForAnAircraft()
         Ui(Sub()
                F.frmIntro.Show()
                F.frmIntro.cmdNext.PerformClick()
                F.frmACSelect.cmdNext.PerformClick()
-               Assert.Empty(Captions)
-               Assert.True(F.frmPilotWeight.Visible)
+               Assert.Equal({"No aircraft selected!"}, Captions)
+               Assert.True(F.frmACSelect.Visible)
            End Sub)
     End Sub
 
@@ -33,7 +33,7 @@ Public Class AircraftTests
                Assert.Equal({"Aircraft weight error!"}, Captions)
                Keys(m, "7500")
                m.cmdNext.PerformClick()
-               Assert.Equal("Aircraft arm error!", Captions.Last())
+               Assert.Equal("Missing aircraft arm!", Captions.Last())
                Keys(m, "210.5")
                m.cmdNext.PerformClick()
                Assert.True(F.frmPilotWeight.Visible)

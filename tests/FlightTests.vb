@@ -42,6 +42,7 @@ Public Class FlightTests
     <Theory>
     <InlineData("0", "500")>
     <InlineData("10", "4401")>
+    <InlineData("11", "1100")>
     Public Sub S76PassengerWeightIsRefusedWithNoPassengersOrOutOfRange(count As String, weight As String)
         Ui(Sub()
                EnterPilots("G-TSTT", "360")
@@ -75,6 +76,16 @@ Public Class FlightTests
     End Sub
 
     <Fact>
+    Public Sub AW139PassengersOverTheTwelveSeatsAreRefused()
+        Ui(Sub()
+               ChooseCG("G-TEST", "170")
+               EnterPax(F.frmEnterPaxWeightAW139, "13", "1000")
+               Assert.Equal({"PAX number error!"}, Captions)
+               Assert.True(F.frmEnterPaxWeightAW139.Visible)
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ChangedRowsKeepTheCentreRowCountAndItsFreeSpace()
         Ui(Sub()
                ChooseCG("G-TEST", "170")
@@ -102,6 +113,15 @@ Public Class FlightTests
                d.cmdUpdate.PerformClick()
                Assert.Equal({3, 0, 2}, {PAXNOFR, PAXNOMR, PAXNORR})
                Assert.Equal({"540", "0", "360"}, {d.txtFRWeight.Text, d.txtMRWeight.Text, d.txtRRWeight.Text})
+               ' Emptying every row and then seating them again keeps the entered weight.
+               d.cmbFRNo.Text = "0"
+               d.cmbRRNo.Text = "0"
+               Answer(DialogResult.No, Sub() d.cmdUpdate.PerformClick())
+               d.cmbFRNo.Text = "3"
+               d.cmbRRNo.Text = "2"
+               Answer(DialogResult.No, Sub() d.cmdUpdate.PerformClick())
+               d.cmdNext.PerformClick()
+               Assert.Equal({540, 360}, {FRONTROWWEIGHT, REARROWWEIGHT})
            End Sub)
     End Sub
 
@@ -142,10 +162,14 @@ Public Class FlightTests
                d.cmdNext.PerformClick()
                Assert.Equal("Hold weight limit exceeded!", Captions.Last())
                Assert.Equal("", d.txtHold.Text)
+               ' A box tapped again goes on from its own digits.
                Tap(d.txtFR)
-               Keys(d, "200")
+               Keys(d, "20")
                Tap(d.txtHold)
                Keys(d, "200")
+               Tap(d.txtFR)
+               Keys(d, "0")
+               Assert.Equal("0 Kgs", d.lblTotalUnallocated.Text)
                d.cmdNext.PerformClick()
                Assert.True(F.frmFuelInput.Visible)
                Assert.Equal({200, 200, 200}, {FRONTROWWEIGHT, CARGOINCABIN, BAGGAGEBAYWEIGHT})

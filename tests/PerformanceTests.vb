@@ -18,6 +18,13 @@ Public Class PerformanceTests
                Assert.Equal({"+377", "3", "10369 lbs", "8103", "2266 lbs", "10040", "1937"},
                             {r.lblOSPAlt.Text, r.lblOSFactoredWindSpeed.Text, r.lblOSFinalWeight.Text, r.lblOSACZFW.Text, r.lblOSDISPLOAD.Text, r.lblHOGE5FinalWeight.Text, r.lblHOGE5DISPLOAD.Text})
            End Sub)
+        ' A density altitude that rounds to 0 ft gives a result too.
+        Ui(Sub()
+               EnterPilots("G-TTST", "360")
+               F.frmCGorPerfSelect.cmdPerf.PerformClick()
+               EnterWeather(F.frmS76CPerfInput, "6", 25, "1049")
+               Assert.True(F.frmS76CPerfResults.Visible)
+           End Sub)
     End Sub
 
     <Fact>
@@ -33,16 +40,17 @@ Public Class PerformanceTests
     End Sub
 
     <Theory>
-    <InlineData("G-TTST", "", "1013", "Wind speed missing!")>
-    <InlineData("G-TTST", "20", "1061", "QFE error!")>
-    <InlineData("G-TEST", "", "1013", "Wind speed missing!")>
-    <InlineData("G-TEST", "20", "943", "QFE error!")>
-    Public Sub MissingWindOrQfeOutOfRangeStaysOnTheInput(reg As String, wind As String, qfe As String, caption As String)
+    <InlineData("G-TTST", "", 15, "1013", "Wind speed missing!")>
+    <InlineData("G-TTST", "20", 15, "1061", "QFE error!")>
+    <InlineData("G-TEST", "", 15, "1013", "Wind speed missing!")>
+    <InlineData("G-TEST", "20", 15, "943", "QFE error!")>
+    <InlineData("G-TEST", "20", 47, "944", "Temperature exceedance")>
+    Public Sub MissingWindOrInputOutOfRangeStaysOnTheInput(reg As String, wind As String, temp As Integer, qfe As String, caption As String)
         Ui(Sub()
                EnterPilots(reg, "170")
                F.frmCGorPerfSelect.cmdPerf.PerformClick()
                Dim screen As Form = If(reg = "G-TEST", CType(F.frmAW139PerfInput, Form), F.frmS76CPerfInput)
-               EnterWeather(screen, wind, 15, qfe)
+               EnterWeather(screen, wind, temp, qfe)
                Assert.Equal(caption, Captions.First())
                Assert.True(screen.Visible)
            End Sub)

@@ -6,6 +6,22 @@ Public Class ResultsTests
         EnterFuel(fuel)
     End Sub
 
+    ''' <summary>G-TTST with three passengers in the centre row and freight in the front row, to the results.</summary>
+    Private Shared Sub ToResultsWithFrontRowFreight()
+        ChooseCG("G-TTST", "360")
+        EnterPax(F.frmEnterPaxWeightS76, "3", "540")
+        F.frmPaxDistributionS76.cmbFRNo.Text = "0"
+        F.frmPaxDistributionS76.cmbMRNo.Text = "3"
+        F.frmPaxDistributionS76.cmdNext.PerformClick()
+        Keys(F.frmBaggageWeightEntry, "100")
+        F.frmBaggageWeightEntry.cmdNext.PerformClick()
+        Tap(F.frmBaggageFreightDistribution2.txtFR)
+        Keys(F.frmBaggageFreightDistribution2, "100")
+        F.frmBaggageFreightDistribution2.cmdNext.PerformClick()
+        Keys(F.frmFuelInput, "1000")
+        F.frmFuelInput.cmdNext.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub FuelGivesTheWeightAndCentreOfGravityWithinLimits()
         Ui(Sub()
@@ -73,11 +89,11 @@ Public Class ResultsTests
     <Fact>
     Public Sub AnotherReEnterAndResetRouteAndClear()
         Ui(Sub()
-               ToResults("360", "1000")
+               ToResultsWithFrontRowFreight()
                F.frmResults.cmdAnother.PerformClick()
                Assert.True(F.frmCGorPerfSelect.Visible)
                Assert.Equal(0, FUELWEIGHT)
-               Assert.Equal("", F.frmFuelInput.txtFuel.Text)
+               Assert.Equal({"", ""}, {F.frmFuelInput.txtFuel.Text, F.frmBaggageFreightDistribution2.txtFR.Text})
            End Sub)
         Ui(Sub()
                ToResults("360", "1000")
@@ -86,11 +102,11 @@ Public Class ResultsTests
                Assert.Equal(0, TOTALWEIGHT)
            End Sub)
         Ui(Sub()
-               ToResults("360", "1000")
+               ToResultsWithFrontRowFreight()
                F.frmResults.cmdRestart.PerformClick()
                Assert.True(F.frmACSelect.Visible)
                Assert.Equal({0, 0, 0}, {PILOTWEIGHT, ACZFW, ACSELECTED})
-               Assert.Equal("", F.frmPilotWeight.txtWeight.Text)
+               Assert.Equal({"", "", "0"}, {F.frmPilotWeight.txtWeight.Text, F.frmBaggageFreightDistribution2.txtFR.Text, F.frmEnterPaxWeightS76.cmbPaxNumber.Text})
            End Sub)
     End Sub
 End Class
