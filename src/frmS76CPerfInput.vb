@@ -46,24 +46,24 @@ Public Class frmS76CPerfInput
         Dim HGE25(,) As Integer
         Dim HGE15(,) As Integer
         Dim HOGE5p As Double
-        Dim PAltInteger(40) As Integer
-        Dim PAltRange As Double
-        Dim PAlt3 As Double
-        Dim OSWindSpeed As Integer
+        Dim DensityAltGrid(40) As Integer
+        Dim DensityAltRange As Double
+        Dim DensityAlt As Double
+        Dim OSFactoredWindSpeed As Integer
         Dim FinalWeight As Double
-        Dim PAlt2 As Integer
-        Dim PAlt25 As Double
-        Dim PAlt15 As Double
+        Dim LowWind As Integer
+        Dim DensityAlt25 As Double
+        Dim DensityAlt15 As Double
         Dim HOGEHoffset25 As Double
         Dim HOGEHoffset15 As Double
         Dim PAlt As Double
         Dim PAltDisplay As String
-        Dim PAltInkHg As Double
+        Dim QFEInHg As Double
         Dim OSQFE As Integer
         Dim OSTemp As Integer
-        Dim StdTemp As Double
-        Dim KIASOffsetInt As Double
-        Dim TDegFTemp As Double
+        Dim OSTempDegF As Double
+        Dim ISATemp As Double
+        Dim OSTempDegR As Double
         Dim TempDisplay As String
         Dim HOGE5APS As Double
         Dim HOGEHoffsetA(40) As Integer
@@ -71,10 +71,10 @@ Public Class frmS76CPerfInput
         Dim HOGE3HoffsetA(40) As Integer
         Dim HOGE3p As Double
         Dim HOGEp As Double
-        Dim OSWindSpeed2 As Integer
+        Dim OSWindSpeed As Integer
         Dim KIASWeight As Integer
         Dim KIASOffset(15) As Integer
-        Dim PImbalance As Integer
+        Dim EngineSpec As Integer
         Dim HOGETInt As Integer
         Dim OSWSOffset As Integer
         Dim KIASInt As Integer
@@ -86,17 +86,17 @@ Public Class frmS76CPerfInput
         ' ErrDisp = 1 means a message has already been shown. Every later check tests it, so the
         ' pilot sees at most one input message per press of Next.
         ErrDisp = 0
-        PAlt2 = 0
-        ' Only one of the three can be checked, and OptSpec2 starts checked, so PImbalance is 2
+        LowWind = 0
+        ' Only one of the three can be checked, and OptSpec2 starts checked, so EngineSpec is 2
         ' unless the pilot picks another. It selects the density-altitude table and the deduction
         ' applied near the end.
-        If optSpec0.Checked = True Then PImbalance = 0
-        If optSpec1.Checked = True Then PImbalance = 1
-        If optSpec2.Checked = True Then PImbalance = 2
+        If optSpec0.Checked = True Then EngineSpec = 0
+        If optSpec1.Checked = True Then EngineSpec = 1
+        If optSpec2.Checked = True Then EngineSpec = 2
 
         ' Val reads leading digits and gives 0 for an empty box, so no exception is raised here;
         ' the empty case is caught just below.
-        OSWindSpeed2 = Microsoft.VisualBasic.Val(txtOSWindSpeed.Text)
+        OSWindSpeed = Microsoft.VisualBasic.Val(txtOSWindSpeed.Text)
 
         'check input data- If parameters not entered produce error msg
         'otherwise continue with rest of subroutine
@@ -104,7 +104,7 @@ Public Class frmS76CPerfInput
 
             ' The zeroed wind speed is still written to lblOSWindSpeed later, but the results form
             ' stays hidden because ErrDisp is set.
-            OSWindSpeed2 = 0
+            OSWindSpeed = 0
             inputMsg = "You have not entered the wind speed. Please enter the wind speed now."
             styleMsg = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             titleMsg = "Wind speed missing!"
@@ -146,13 +146,13 @@ Public Class frmS76CPerfInput
 
         End If
 
-        ' Despite the name, StdTemp is the OAT in degrees F, and TDegFTemp is the same in degrees
-        ' Rankine, as the density-altitude formula needs. Example: 15 C gives 59 F and 518.69 R.
-        StdTemp = OSTemp * 1.8 + 32
-        TDegFTemp = StdTemp + 459.69
+        ' OSTempDegF is the OAT in degrees F, and OSTempDegR is the same in degrees Rankine, as the
+        ' density-altitude formula needs. Example: 15 C gives 59 F and 518.69 R.
+        OSTempDegF = OSTemp * 1.8 + 32
+        OSTempDegR = OSTempDegF + 459.69
 
         If txtOSQFE.Text = "" And ErrDisp <> 1 Then
-            OSWindSpeed2 = 0
+            OSWindSpeed = 0
 
             inputMsg = "You have not entered the platform QFE. Please enter the platform QFE now."
             styleMsg = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
@@ -169,7 +169,7 @@ Public Class frmS76CPerfInput
         ' An empty QFE also reads as 0 here, but the check above has already set ErrDisp, so only
         ' one message appears. The accepted QFE range is 944..1060.
         If Microsoft.VisualBasic.Val(txtOSQFE.Text) < 944 And ErrDisp <> 1 Then
-            OSWindSpeed2 = 0
+            OSWindSpeed = 0
             inputMsg = "The QFE you have entered seems too low. Please try again."
             styleMsg = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             titleMsg = "QFE error!"
@@ -184,7 +184,7 @@ Public Class frmS76CPerfInput
         End If
 
         If Microsoft.VisualBasic.Val(txtOSQFE.Text) > 1060 And ErrDisp <> 1 Then
-            OSWindSpeed2 = 0
+            OSWindSpeed = 0
             inputMsg = "The QFE you have entered seems too high. Please try again."
             styleMsg = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             titleMsg = "QFE error!"
@@ -205,16 +205,16 @@ Public Class frmS76CPerfInput
         ' and QFE 1030 gives -493 ft. The accepted QFE range maps to about -1363..2001 ft.
         PAlt = (1013 - OSQFE) * 29
         ' Converts mbar to inches of mercury: 1013 / 33.8653 is about 29.91.
-        PAltInkHg = Microsoft.VisualBasic.Val(txtOSQFE.Text) / 33.8653
+        QFEInHg = Microsoft.VisualBasic.Val(txtOSQFE.Text) / 33.8653
 
         'Check if outside of approximate HOGE TLChart limit OAT = ISA + 37 degrees C, viz
         'OAT = 15 - 1.98mbar per 100 feet
-        KIASOffsetInt = Format(15 - (PAlt * 0.0019812), "####")
+        ISATemp = Format(15 - (PAlt * 0.0019812), "####")
 
         ' The spin box already stops at 49 C, so this only fires when the rounded ISA temperature
         ' is 11 C or less. That needs QFE below about 952 mbar.
-        If OSTemp > KIASOffsetInt + 37 And ErrDisp <> 1 Then
-            OSWindSpeed2 = 0
+        If OSTemp > ISATemp + 37 And ErrDisp <> 1 Then
+            OSWindSpeed = 0
             inputMsg = "The temperature and Platform QFE combination are such that the S76C operating temperature limitation of ISA + 37 degrees C will been exceeded. The flight cannot proceed under such conditions."
             styleMsg = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             titleMsg = "Temperature exceedance"
@@ -228,12 +228,12 @@ Public Class frmS76CPerfInput
         'Check if the platform QFE and temperature will give a density altitude
         'less than 2000' as this program only provides performance figures up to
         'a density altitude of 2000'
-        PAlt3 = Format(145366 * (1 - (17.326 * PAltInkHg / TDegFTemp) ^ 0.235), "####0")
+        DensityAlt = Format(145366 * (1 - (17.326 * QFEInHg / OSTempDegR) ^ 0.235), "####0")
 
         ' The weight tables stop at 2000 ft, which is why this is the upper limit. There is no
         ' lower limit: a density altitude below -1900 ft is extrapolated from the first two rows.
-        If PAlt3 > 2000 And ErrDisp <> 1 Then
-            OSWindSpeed2 = 0
+        If DensityAlt > 2000 And ErrDisp <> 1 Then
+            OSWindSpeed = 0
             inputMsg = "The temperature and Platform QFE combination gives a density altitude that exceeds 2000 feet. This program provides offshore performance data up to 2000' density altitude. Please use the performance data in the S76C flight manual."
             styleMsg = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             titleMsg = "Density Altitude limit!"
@@ -246,46 +246,46 @@ Public Class frmS76CPerfInput
 
         ' Density-altitude grid: index n holds (n - 20) x 100 ft, so 1..40 covers -1900..2000 ft
         ' and index 0 is never read. The three weight tables below share this indexing.
-        PAltInteger(1) = "-1900"
-        PAltInteger(2) = "-1800"
-        PAltInteger(3) = "-1700"
-        PAltInteger(4) = "-1600"
-        PAltInteger(5) = "-1500"
-        PAltInteger(6) = "-1400"
-        PAltInteger(7) = "-1300"
-        PAltInteger(8) = "-1200"
-        PAltInteger(9) = "-1100"
-        PAltInteger(10) = "-1000"
-        PAltInteger(11) = "-900"
-        PAltInteger(12) = "-800"
-        PAltInteger(13) = "-700"
-        PAltInteger(14) = "-600"
-        PAltInteger(15) = "-500"
-        PAltInteger(16) = "-400"
-        PAltInteger(17) = "-300"
-        PAltInteger(18) = "-200"
-        PAltInteger(19) = "-100"
-        PAltInteger(20) = "0"
-        PAltInteger(21) = "100"
-        PAltInteger(22) = "200"
-        PAltInteger(23) = "300"
-        PAltInteger(24) = "400"
-        PAltInteger(25) = "500"
-        PAltInteger(26) = "600"
-        PAltInteger(27) = "700"
-        PAltInteger(28) = "800"
-        PAltInteger(29) = "900"
-        PAltInteger(30) = "1000"
-        PAltInteger(31) = "1100"
-        PAltInteger(32) = "1200"
-        PAltInteger(33) = "1300"
-        PAltInteger(34) = "1400"
-        PAltInteger(35) = "1500"
-        PAltInteger(36) = "1600"
-        PAltInteger(37) = "1700"
-        PAltInteger(38) = "1800"
-        PAltInteger(39) = "1900"
-        PAltInteger(40) = "2000"
+        DensityAltGrid(1) = "-1900"
+        DensityAltGrid(2) = "-1800"
+        DensityAltGrid(3) = "-1700"
+        DensityAltGrid(4) = "-1600"
+        DensityAltGrid(5) = "-1500"
+        DensityAltGrid(6) = "-1400"
+        DensityAltGrid(7) = "-1300"
+        DensityAltGrid(8) = "-1200"
+        DensityAltGrid(9) = "-1100"
+        DensityAltGrid(10) = "-1000"
+        DensityAltGrid(11) = "-900"
+        DensityAltGrid(12) = "-800"
+        DensityAltGrid(13) = "-700"
+        DensityAltGrid(14) = "-600"
+        DensityAltGrid(15) = "-500"
+        DensityAltGrid(16) = "-400"
+        DensityAltGrid(17) = "-300"
+        DensityAltGrid(18) = "-200"
+        DensityAltGrid(19) = "-100"
+        DensityAltGrid(20) = "0"
+        DensityAltGrid(21) = "100"
+        DensityAltGrid(22) = "200"
+        DensityAltGrid(23) = "300"
+        DensityAltGrid(24) = "400"
+        DensityAltGrid(25) = "500"
+        DensityAltGrid(26) = "600"
+        DensityAltGrid(27) = "700"
+        DensityAltGrid(28) = "800"
+        DensityAltGrid(29) = "900"
+        DensityAltGrid(30) = "1000"
+        DensityAltGrid(31) = "1100"
+        DensityAltGrid(32) = "1200"
+        DensityAltGrid(33) = "1300"
+        DensityAltGrid(34) = "1400"
+        DensityAltGrid(35) = "1500"
+        DensityAltGrid(36) = "1600"
+        DensityAltGrid(37) = "1700"
+        DensityAltGrid(38) = "1800"
+        DensityAltGrid(39) = "1900"
+        DensityAltGrid(40) = "2000"
 
         ' Maximum weight in lb per density-altitude row for engine spec 0; the next two tables are
         ' for specs 1 and 2. In all three, values never rise from one row to the next.
@@ -413,38 +413,38 @@ Public Class frmS76CPerfInput
         HOGE3HoffsetA(40) = "10500"
 
         For I = 2 To 39
-            If PAlt3 <= PAltInteger(I) Then Exit For
+            If DensityAlt <= DensityAltGrid(I) Then Exit For
         Next I
 
-        PAlt15 = PAltInteger(I - 1)
-        PAlt25 = PAltInteger(I)
+        DensityAlt15 = DensityAltGrid(I - 1)
+        DensityAlt25 = DensityAltGrid(I)
 
-        If PImbalance = 0 Then
+        If EngineSpec = 0 Then
             HOGEHoffset15 = HOGEHoffsetA(I - 1)
             HOGEHoffset25 = HOGEHoffsetA(I)
         End If
-        If PImbalance = 1 Then
+        If EngineSpec = 1 Then
             HOGEHoffset15 = HOGE5HoffsetA(I - 1)
             HOGEHoffset25 = HOGE5HoffsetA(I)
         End If
-        If PImbalance = 2 Then
+        If EngineSpec = 2 Then
             HOGEHoffset15 = HOGE3HoffsetA(I - 1)
             HOGEHoffset25 = HOGE3HoffsetA(I)
         End If
 
-        ' Linear interpolation between the two bracketing rows. Example, spec 0 at PAlt3 = 250:
+        ' Linear interpolation between the two bracketing rows. Example, spec 0 at DensityAlt = 250:
         ' the 200 and 300 ft rows hold 11146 and 11102, so HOGEp = -44, HOGE5p = 50 and HOGE3p =
         ' -22, giving 11124 lb.
-        PAltRange = PAlt25 - PAlt15
+        DensityAltRange = DensityAlt25 - DensityAlt15
         HOGEp = HOGEHoffset25 - HOGEHoffset15
 
-        HOGE5p = PAlt25 - PAlt3
-        HOGE3p = (HOGEp / PAltRange) * HOGE5p
+        HOGE5p = DensityAlt25 - DensityAlt
+        HOGE3p = (HOGEp / DensityAltRange) * HOGE5p
         HOGE5APS = Format(HOGEHoffset25 - HOGE3p, "#####")
         FinalWeight = HOGE5APS
 
         'Add the weight benefit of the factored (half) wind speed
-        OSWindSpeed = Format(Int((OSWindSpeed2 * 10 + 0.5) / 10 / 2), "0")
+        OSFactoredWindSpeed = Format(Int((OSWindSpeed * 10 + 0.5) / 10 / 2), "0")
 
         ' Weight credit in lb by factored wind, indexed by knots 4..15; indices 0..3 are never
         ' read.
@@ -464,26 +464,26 @@ Public Class frmS76CPerfInput
         ' KIASWeight is reset to 0 on every non-matching pass, and the loop exits on a match, so
         ' factored winds below 4 leave it at 0.
         For KIASInt = 4 To 15
-            If OSWindSpeed = KIASInt Then
-                KIASWeight = Val(KIASOffset(KIASInt))
+            If OSFactoredWindSpeed = KIASInt Then
+                KIASWeight = KIASOffset(KIASInt)
                 Exit For
             End If
             KIASWeight = 0
         Next KIASInt
 
         ' Above 15 kt factored wind the credit stays at the 15 kt value.
-        If OSWindSpeed >= 15 Then KIASWeight = 750
+        If OSFactoredWindSpeed >= 15 Then KIASWeight = 750
 
         FinalWeight = FinalWeight + KIASWeight
         ' The cap comes before the low-wind deduction, so once that deduction runs FinalWeight is
-        ' at most 11400. The lblLowWind test below then depends on PAlt2 alone.
+        ' at most 11400. The lblLowWind test below then depends on LowWind alone.
         If FinalWeight > 11700 Then FinalWeight = 11700
 
-        ' Factored wind under 5 kt (actual wind under 10 kt) costs 300 lb; PAlt2 records this for
+        ' Factored wind under 5 kt (actual wind under 10 kt) costs 300 lb; LowWind records this for
         ' the low-wind label.
-        If OSWindSpeed < 5 Then
+        If OSFactoredWindSpeed < 5 Then
             FinalWeight = FinalWeight - 300
-            PAlt2 = 1
+            LowWind = 1
         End If
 
         ' Negative values carry their own sign, so only positive ones get a '+'; zero shows as 0.
@@ -503,8 +503,8 @@ Public Class frmS76CPerfInput
         frmS76CPerfResults.lblOSQFE.Text = OSQFE
         frmS76CPerfResults.lblOSPAlt.Text = PAltDisplay
         frmS76CPerfResults.lblOSTemp.Text = TempDisplay
-        frmS76CPerfResults.lblOSWindSpeed.Text = OSWindSpeed2
-        frmS76CPerfResults.lblOSFactoredWindSpeed.Text = OSWindSpeed
+        frmS76CPerfResults.lblOSWindSpeed.Text = OSWindSpeed
+        frmS76CPerfResults.lblOSFactoredWindSpeed.Text = OSFactoredWindSpeed
 
         frmS76CPerfResults.lblOSFinalWeight.Text = FinalWeight & " lbs"
         frmS76CPerfResults.lblOSACZFW.Text = ACZFW
@@ -512,7 +512,7 @@ Public Class frmS76CPerfInput
         ' FinalWeight.
         DispLoad = FinalWeight - ACZFW
         frmS76CPerfResults.lblOSDISPLOAD.Text = DispLoad & " lbs"
-        If PAlt2 = 1 And FinalWeight < 11700 Then
+        If LowWind = 1 And FinalWeight < 11700 Then
             frmS76CPerfResults.lblLowWind.Visible = True
         Else
             frmS76CPerfResults.lblLowWind.Visible = False
@@ -536,15 +536,15 @@ Public Class frmS76CPerfInput
 
         ' Setup arrays
 
-        If OSWindSpeed > 30 Then OSWindSpeed = 30
-        If OSWindSpeed < 0 Then OSWindSpeed = 0
+        If OSFactoredWindSpeed > 30 Then OSFactoredWindSpeed = 30
+        If OSFactoredWindSpeed < 0 Then OSFactoredWindSpeed = 0
 
         ' Each wind band fills HGE15 with the table for its lower wind bound and HGE25 with the
         ' table for its upper bound. It also sets OSWSOffset to the knots above the lower bound
         ' (0..5). The HGE25 figures of one band equal the HGE15 figures of the next, so the result
         ' is continuous across band edges; keep those pairs matched when editing. In this
         ' zero-wind band OSWSOffset stays at its default 0, so only HGE15 affects the result.
-        If OSWindSpeed <= 0 Then
+        If OSFactoredWindSpeed <= 0 Then
 
             'Speed 0 deg
             HGE15(4, 1) = "11100"
@@ -638,9 +638,9 @@ Public Class frmS76CPerfInput
         End If
 
         '_______________________
-        If OSWindSpeed > 0 And OSWindSpeed <= 5 Then
+        If OSFactoredWindSpeed > 0 And OSFactoredWindSpeed <= 5 Then
 
-            OSWSOffset = OSWindSpeed
+            OSWSOffset = OSFactoredWindSpeed
             'Speed 0 deg
             HGE15(4, 1) = "11110"
             HGE15(4, 2) = "10860"
@@ -733,9 +733,9 @@ Public Class frmS76CPerfInput
             HGE25(1, 10) = "10520"
         End If
 
-        If OSWindSpeed > 5 And OSWindSpeed <= 10 Then
+        If OSFactoredWindSpeed > 5 And OSFactoredWindSpeed <= 10 Then
 
-            OSWSOffset = OSWindSpeed - 5
+            OSWSOffset = OSFactoredWindSpeed - 5
             'Speed 0 deg
             HGE15(4, 1) = "11250"
             HGE15(4, 2) = "11000"
@@ -829,9 +829,9 @@ Public Class frmS76CPerfInput
 
 
         '__________________________
-        If OSWindSpeed > 10 And OSWindSpeed <= 15 Then
+        If OSFactoredWindSpeed > 10 And OSFactoredWindSpeed <= 15 Then
 
-            OSWSOffset = OSWindSpeed - 10
+            OSWSOffset = OSFactoredWindSpeed - 10
             'Speed 0 deg
             HGE15(4, 1) = "11500"
             HGE15(4, 2) = "11300"
@@ -924,9 +924,9 @@ Public Class frmS76CPerfInput
         End If
 
         '__________________________________
-        If OSWindSpeed > 15 And OSWindSpeed <= 20 Then
+        If OSFactoredWindSpeed > 15 And OSFactoredWindSpeed <= 20 Then
 
-            OSWSOffset = OSWindSpeed - 15
+            OSWSOffset = OSFactoredWindSpeed - 15
             'Speed 0 deg
             HGE15(4, 1) = "11700"
             HGE15(4, 2) = "11700"
@@ -1019,9 +1019,9 @@ Public Class frmS76CPerfInput
         End If
 
         '____________________________________________
-        If OSWindSpeed > 20 And OSWindSpeed <= 25 Then
+        If OSFactoredWindSpeed > 20 And OSFactoredWindSpeed <= 25 Then
 
-            OSWSOffset = OSWindSpeed - 20
+            OSWSOffset = OSFactoredWindSpeed - 20
             'Speed 0 deg
             HGE15(4, 1) = "11700"
             HGE15(4, 2) = "11700"
@@ -1113,9 +1113,9 @@ Public Class frmS76CPerfInput
             HGE25(1, 10) = "11700"
         End If
 
-        If OSWindSpeed > 25 And OSWindSpeed <= 30 Then
+        If OSFactoredWindSpeed > 25 And OSFactoredWindSpeed <= 30 Then
 
-            OSWSOffset = OSWindSpeed - 25
+            OSWSOffset = OSFactoredWindSpeed - 25
             'Speed 0 deg
             HGE15(4, 1) = "11700"
             HGE15(4, 2) = "11700"
@@ -1207,9 +1207,9 @@ Public Class frmS76CPerfInput
             HGE25(1, 10) = "11700"
         End If
 
-        If OSWindSpeed > 30 And OSWindSpeed <= 35 Then
+        If OSFactoredWindSpeed > 30 And OSFactoredWindSpeed <= 35 Then
 
-            OSWSOffset = OSWindSpeed - 30
+            OSWSOffset = OSFactoredWindSpeed - 30
             'Speed 0 deg
             HGE15(4, 1) = "11700"
             HGE15(4, 2) = "11700"
@@ -1378,7 +1378,7 @@ Public Class frmS76CPerfInput
 
             If response = MsgBoxResult.Ok Then
                 ErrDisp = 1
-                GoTo ContinueFrmS76CPerfInput10
+                GoTo ShowResults
             End If
 
         End If
@@ -1392,7 +1392,7 @@ Public Class frmS76CPerfInput
 
             If response = MsgBoxResult.Ok Then
                 ErrDisp = 1
-                GoTo ContinueFrmS76CPerfInput10
+                GoTo ShowResults
             End If
 
         End If
@@ -1400,16 +1400,16 @@ Public Class frmS76CPerfInput
         ' Deductions: 300 lb when factored wind is under 5 kt, then 75 lb for spec 1 or 150 lb for
         ' spec 0; spec 2 takes none. Together they can bring the shown weight up to 450 lb below
         ' the value checked above, and no cap or minimum is applied afterwards.
-        If OSWindSpeed < 5 Then
+        If OSFactoredWindSpeed < 5 Then
             HOGE5Hoffset = HOGE5Hoffset - 300
-            PAlt2 = 1
+            LowWind = 1
         End If
 
-        If PImbalance = 1 Then
+        If EngineSpec = 1 Then
             HOGE5Hoffset = HOGE5Hoffset - 75
         End If
 
-        If PImbalance = 0 Then
+        If EngineSpec = 0 Then
             HOGE5Hoffset = HOGE5Hoffset - 150
         End If
 
@@ -1420,10 +1420,10 @@ Public Class frmS76CPerfInput
         frmS76CPerfResults.lblHOGE5FinalWeight.Text = HOGE5Hoffset
         frmS76CPerfResults.lblHOGE5ACZFW.Text = ACZFW
         ' Goes negative when the deductions above take the weight below ACZFW.
-        DispLoad = Val(HOGE5Hoffset) - ACZFW
+        DispLoad = HOGE5Hoffset - ACZFW
         frmS76CPerfResults.lblHOGE5DISPLOAD.Text = DispLoad
 
-ContinueFrmS76CPerfInput10:
+ShowResults:
 
         ' On error the form stays up, with the offending box highlighted where the check did so,
         ' ready for correction and another press of Next.
