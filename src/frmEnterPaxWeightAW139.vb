@@ -4,7 +4,7 @@
 ''' entry when there are no passengers.
 ''' </summary>
 Public Class frmEnterPaxWeightAW139
-    Private Sub frmEnterPaxWeight_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmEnterPaxWeightAW139_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     End Sub
     Private Sub cmdQuit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         frmIntro.Close()
@@ -88,7 +88,7 @@ Public Class frmEnterPaxWeightAW139
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Dim PAXCHECK As String
         Dim PAXCHECKID As String
-        Dim RESPONSE As MsgBoxStyle
+        Dim PAXSTYLE As MsgBoxStyle
         Dim PAXRESPONSE As MsgBoxResult
         Dim PAXWEIGHTMODULUS As Single
         Dim PAXWEIGHTUNIFORM As Integer
@@ -111,13 +111,13 @@ Public Class frmEnterPaxWeightAW139
         ' leads to baggage entry.
         If PAXNUMBER = 0 And PAXWEIGHT > 0 Then
             PAXCHECK = "You have entered a passenger weight with zero passengers selected in the drop-down box. Please try again"
-            RESPONSE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
+            PAXSTYLE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
             PAXCHECKID = "No PAX entered with weight above zero!"
 
-            PAXRESPONSE = MsgBox(PAXCHECK, RESPONSE, PAXCHECKID)
+            PAXRESPONSE = MsgBox(PAXCHECK, PAXSTYLE, PAXCHECKID)
 
-            'If RESPONSE is OK (= 1) then exit sub
-            If PAXRESPONSE = 1 Then
+            'If PAXRESPONSE is OK then exit sub
+            If PAXRESPONSE = MsgBoxResult.Ok Then
                 Exit Sub
             End If
 
@@ -130,30 +130,30 @@ Public Class frmEnterPaxWeightAW139
             ' The rows hold four seats each, so 12 is the most that can be placed.
             If PAXNUMBER > 12 Then
                 PAXCHECK = "There are only 12 passenger seats. Please select the number of passengers again."
-                RESPONSE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
+                PAXSTYLE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
                 PAXCHECKID = "PAX number error!"
-                PAXRESPONSE = MsgBox(PAXCHECK, RESPONSE, PAXCHECKID)
+                PAXRESPONSE = MsgBox(PAXCHECK, PAXSTYLE, PAXCHECKID)
                 Exit Sub
             End If
 
             ' The weight range 40 to 2000 is checked only when there are passengers.
             If PAXNUMBER > 0 AndAlso (PAXWEIGHT < 40 Or PAXWEIGHT > 2000) Then
                 PAXCHECK = "The total passenger weight seems wrong. Please enter the total passenger weight again."
-                RESPONSE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
+                PAXSTYLE = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + MsgBoxStyle.DefaultButton1
                 PAXCHECKID = "PAX weight error!"
-                PAXRESPONSE = MsgBox(PAXCHECK, RESPONSE, PAXCHECKID)
+                PAXRESPONSE = MsgBox(PAXCHECK, PAXSTYLE, PAXCHECKID)
 
-                'If RESPONSE is OK (= 1) then exit sub
-                If PAXRESPONSE = 1 Then
+                'If PAXRESPONSE is OK then exit sub
+                If PAXRESPONSE = MsgBoxResult.Ok Then
                     Exit Sub
                 End If
             End If
-            If ((PAXNUMBER > 0)) Then
+            If PAXNUMBER > 0 Then
                 ' The per-passenger weight is rounded down, and the leftover kilos go into the
                 ' front row. For example, 500 over 7 gives 71 each with 3 left over: front 4 x 71
                 ' + 3 = 287, middle 3 x 71 = 213, total 500.
                 PAXWEIGHTUNIFORM = Int(PAXWEIGHT / PAXNUMBER)
-                PAXWEIGHTMODULUS = Int(PAXWEIGHT - (PAXWEIGHTUNIFORM * PAXNUMBER))
+                PAXWEIGHTMODULUS = PAXWEIGHT - PAXWEIGHTUNIFORM * PAXNUMBER
             End If
             ' Rows fill front first, up to four seats each, then middle, then rear.
             If PAXNUMBER = 0 Then
@@ -294,14 +294,14 @@ Public Class frmEnterPaxWeightAW139
             End If
             ' The distribution form is filled before it is shown, so it opens already showing the
             ' computed split.
-            frmPaxDistributionAW139.cmbFRNo.Text = CSng(PAXNOFR)
-            frmPaxDistributionAW139.cmbMRNo.Text = CSng(PAXNOMR)
-            frmPaxDistributionAW139.cmbRRNo.Text = CSng(PAXNORR)
-            frmPaxDistributionAW139.txtFRWeight.Text = CSng(PAXWEIGHTFR)
-            frmPaxDistributionAW139.txtMRWeight.Text = CSng(PAXWEIGHTMR)
-            frmPaxDistributionAW139.txtRRWeight.Text = CSng(PAXWEIGHTRR)
-            frmPaxDistributionAW139.txtTotalNo.Text = CSng(PAXNOTOTAL)
-            frmPaxDistributionAW139.txtTotalWeight.Text = CSng(PAXWEIGHTTOTAL)
+            frmPaxDistributionAW139.cmbFRNo.Text = PAXNOFR
+            frmPaxDistributionAW139.cmbMRNo.Text = PAXNOMR
+            frmPaxDistributionAW139.cmbRRNo.Text = PAXNORR
+            frmPaxDistributionAW139.txtFRWeight.Text = PAXWEIGHTFR
+            frmPaxDistributionAW139.txtMRWeight.Text = PAXWEIGHTMR
+            frmPaxDistributionAW139.txtRRWeight.Text = PAXWEIGHTRR
+            frmPaxDistributionAW139.txtTotalNo.Text = PAXNOTOTAL
+            frmPaxDistributionAW139.txtTotalWeight.Text = PAXWEIGHTTOTAL
         End If
         frmPaxDistributionAW139.lblCurrentAircraft.Text = "Current aircraft is: " & ACREG
         frmBaggageWeightEntry.lblCurrentAircraft.Text = "Current aircraft is: " & ACREG

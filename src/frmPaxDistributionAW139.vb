@@ -9,12 +9,10 @@ Public Class frmPaxDistributionAW139
 
     Private Sub cmdNext_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Dim PAXWEIGHTPERSEAT As Integer
-        Dim PAXPERSEAT As Single
+        Dim PAXWEIGHTMODULUS As Single
         Dim FRWEIGHT As Single
         Dim MRWEIGHT As Single
         Dim RRWEIGHT As Single
-        Dim MaxPAX As Integer
-        Dim TOTALWEIGHT As Single
         Dim NUMBERSEATED As Integer
         Dim SEATEDWEIGHT As Single
         Dim TEXT As String
@@ -35,7 +33,7 @@ Public Class frmPaxDistributionAW139
             ' to PAXWEIGHT. Example: 500 over 3 seated gives 166 per seat and a remainder of 2.
             ' With 1 passenger in each row, the rows get 168, 166 and 166.
             PAXWEIGHTPERSEAT = Int(PAXWEIGHT / NUMBERSEATED)
-            PAXPERSEAT = Int(PAXWEIGHT - PAXWEIGHTPERSEAT * NUMBERSEATED)
+            PAXWEIGHTMODULUS = PAXWEIGHT - PAXWEIGHTPERSEAT * NUMBERSEATED
         End If
 
         ' When only one row is occupied, that row takes the whole PAXWEIGHT and the per-seat split
@@ -55,53 +53,51 @@ Public Class frmPaxDistributionAW139
         If Val(cmbFRNo.Text) > 0 And Val(cmbMRNo.Text) > 0 And Val(cmbRRNo.Text) = 0 Then
             ' The remainder goes to the front row, or to the centre row when the front row is
             ' empty.
-            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXPERSEAT
+            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXWEIGHTMODULUS
             MRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbMRNo.Text)
             RRWEIGHT = 0
         End If
 
         If Val(cmbFRNo.Text) > 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
-            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXPERSEAT
+            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXWEIGHTMODULUS
             MRWEIGHT = 0
             RRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbRRNo.Text)
         End If
 
         If Val(cmbFRNo.Text) = 0 And Val(cmbMRNo.Text) > 0 And Val(cmbRRNo.Text) > 0 Then
             FRWEIGHT = 0
-            MRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbMRNo.Text) + PAXPERSEAT
+            MRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbMRNo.Text) + PAXWEIGHTMODULUS
             RRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbRRNo.Text)
         End If
 
         If Val(cmbFRNo.Text) > 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
-            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXPERSEAT
+            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXWEIGHTMODULUS
             MRWEIGHT = 0
             RRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbRRNo.Text)
         End If
 
         If Val(cmbFRNo.Text) > 0 And Val(cmbMRNo.Text) > 0 And Val(cmbRRNo.Text) > 0 Then
-            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXPERSEAT
+            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXWEIGHTMODULUS
             MRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbMRNo.Text)
             RRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbRRNo.Text)
         End If
 
 
-        MaxPAX = Val(cmbFRNo.Text) + Val(cmbMRNo.Text) + Val(cmbRRNo.Text)
-        SEATEDWEIGHT = Val(FRWEIGHT) + Val(MRWEIGHT) + Val(RRWEIGHT)
+        SEATEDWEIGHT = FRWEIGHT + MRWEIGHT + RRWEIGHT
 
         If Val(cmbFRNo.Text) + Val(cmbMRNo.Text) + Val(cmbRRNo.Text) <> PAXNUMBER Then
 
             TEXT = "You have changed the number of passengers from " & PAXNUMBER & " to " & NUMBERSEATED & ". Do you want to re-enter the total passenger weight?"
-            ' MsgBox style 276 is Yes/No with a critical icon and No as the default button. Yes
-            ' goes back to weight entry before anything on this screen or the row totals is
-            ' stored.
-            If MsgBox(TEXT, 276, "PAX number change!") = MsgBoxResult.Yes Then
+            ' No is the default button. Yes goes back to weight entry before anything on this
+            ' screen or the row totals is stored.
+            If MsgBox(TEXT, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "PAX number change!") = MsgBoxResult.Yes Then
                 Me.Hide()
                 frmEnterPaxWeightAW139.Show()
                 Exit Sub
             Else
                 ' No keeps the new seat count as the passenger number, so the same warning does
                 ' not appear again for this count.
-                PAXNUMBER = MaxPAX
+                PAXNUMBER = NUMBERSEATED
             End If
 
         End If
@@ -119,7 +115,7 @@ Public Class frmPaxDistributionAW139
         FRONTROWWEIGHT = FRONTROWWEIGHT + FRWEIGHT
         MIDDLEROWWEIGHT = MIDDLEROWWEIGHT + MRWEIGHT
         REARROWWEIGHT = REARROWWEIGHT + RRWEIGHT
-        txtTotalNo.Text = MaxPAX
+        txtTotalNo.Text = NUMBERSEATED
         txtTotalWeight.Text = SEATEDWEIGHT
 
         ' An empty row shows its baggage and freight entry on the distribution form, and an
@@ -165,12 +161,10 @@ Public Class frmPaxDistributionAW139
     ''' </summary>
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         Dim PAXWEIGHTPERSEAT As Integer
-        Dim PAXPERSEAT As Single
+        Dim PAXWEIGHTMODULUS As Single
         Dim FRWEIGHT As Single
         Dim MRWEIGHT As Single
         Dim RRWEIGHT As Single
-        Dim MaxPAX As Integer
-        Dim TOTALWEIGHT As Single
         Dim NUMBERSEATED As Integer
         Dim SEATEDWEIGHT As Single
         Dim TEXT As String
@@ -180,7 +174,7 @@ Public Class frmPaxDistributionAW139
 
         If NUMBERSEATED > 0 Then
             PAXWEIGHTPERSEAT = Int(PAXWEIGHT / NUMBERSEATED)
-            PAXPERSEAT = Int(PAXWEIGHT - PAXWEIGHTPERSEAT * NUMBERSEATED)
+            PAXWEIGHTMODULUS = PAXWEIGHT - PAXWEIGHTPERSEAT * NUMBERSEATED
         End If
 
         If Val(cmbFRNo.Text) = 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
@@ -196,49 +190,48 @@ Public Class frmPaxDistributionAW139
         End If
 
         If Val(cmbFRNo.Text) > 0 And Val(cmbMRNo.Text) > 0 And Val(cmbRRNo.Text) = 0 Then
-            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXPERSEAT
+            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXWEIGHTMODULUS
             MRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbMRNo.Text)
             RRWEIGHT = 0
         End If
 
         If Val(cmbFRNo.Text) > 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
-            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXPERSEAT
+            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXWEIGHTMODULUS
             MRWEIGHT = 0
             RRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbRRNo.Text)
         End If
 
         If Val(cmbFRNo.Text) = 0 And Val(cmbMRNo.Text) > 0 And Val(cmbRRNo.Text) > 0 Then
             FRWEIGHT = 0
-            MRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbMRNo.Text) + PAXPERSEAT
+            MRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbMRNo.Text) + PAXWEIGHTMODULUS
             RRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbRRNo.Text)
         End If
 
         If Val(cmbFRNo.Text) > 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
-            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXPERSEAT
+            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXWEIGHTMODULUS
             MRWEIGHT = 0
             RRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbRRNo.Text)
         End If
 
         If Val(cmbFRNo.Text) > 0 And Val(cmbMRNo.Text) > 0 And Val(cmbRRNo.Text) > 0 Then
-            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXPERSEAT
+            FRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbFRNo.Text) + PAXWEIGHTMODULUS
             MRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbMRNo.Text)
             RRWEIGHT = PAXWEIGHTPERSEAT * Val(cmbRRNo.Text)
         End If
 
 
-        MaxPAX = Val(cmbFRNo.Text) + Val(cmbMRNo.Text) + Val(cmbRRNo.Text)
         SEATEDWEIGHT = FRWEIGHT + MRWEIGHT + RRWEIGHT
 
         If Val(cmbFRNo.Text) + Val(cmbMRNo.Text) + Val(cmbRRNo.Text) <> PAXNUMBER Then
 
             TEXT = "You have changed the number of passengers from " & PAXNUMBER & " to " & NUMBERSEATED & ". Do you want to re-enter the total passenger weight?"
             ' Yes leaves the displayed row weights as they were before this click.
-            If MsgBox(TEXT, 276, "PAX number change!") = MsgBoxResult.Yes Then
+            If MsgBox(TEXT, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "PAX number change!") = MsgBoxResult.Yes Then
                 Me.Hide()
                 frmEnterPaxWeightAW139.Show()
                 Exit Sub
             Else
-                PAXNUMBER = MaxPAX
+                PAXNUMBER = NUMBERSEATED
                 If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
                 PAXNOFR = Val(cmbFRNo.Text)
                 PAXNOMR = Val(cmbMRNo.Text)
@@ -256,7 +249,7 @@ Public Class frmPaxDistributionAW139
         txtFRWeight.Text = FRWEIGHT
         txtMRWeight.Text = MRWEIGHT
         txtRRWeight.Text = RRWEIGHT
-        txtTotalNo.Text = MaxPAX
+        txtTotalNo.Text = NUMBERSEATED
         txtTotalWeight.Text = SEATEDWEIGHT
 
     End Sub

@@ -34,7 +34,7 @@ Public Class frmPaxDistributionS76
                 ' For example, 1000 over 7 passengers gives AVWT 142 and EXTRAWT 1000 - 994 = 6,
                 ' so the row sums still add back to 1000.
                 AVWT = Int(PAXWEIGHT / TotalNo)
-                EXTRAWT = Int(PAXWEIGHT - AVWT * (TotalNo))
+                EXTRAWT = PAXWEIGHT - AVWT * TotalNo
             End If
             'allocate extra weight to single rows
             If Val(cmbFRNo.Text) = 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
@@ -80,7 +80,7 @@ Public Class frmPaxDistributionS76
         If ACTYPE = "S76C" Then
             If TotalNo > 0 Then
                 AVWT = Int(PAXWEIGHT / TotalNo)
-                EXTRAWT = Int(PAXWEIGHT - AVWT * (TotalNo))
+                EXTRAWT = PAXWEIGHT - AVWT * TotalNo
             End If
             'allocate extra weight to single rows
             If Val(cmbFRNo.Text) = 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
@@ -122,10 +122,8 @@ Public Class frmPaxDistributionS76
             End If
 
         End If
-        Dim Total As Integer
-        Total = Val(cmbFRNo.Text) + Val(cmbMRNo.Text) + Val(cmbRRNo.Text)
-        Dim v_total As Single
-        v_total = Val(FRWT) + Val(MRWT) + Val(RRWT)
+        Dim SeatedWeight As Single
+        SeatedWeight = FRWT + MRWT + RRWT
         ' If the seat counts no longer match PAXNUMBER, the user chooses between re-entering the
         ' weight and keeping the new count.
         If Val(cmbFRNo.Text) + Val(cmbMRNo.Text) + Val(cmbRRNo.Text) = PAXNUMBER Then
@@ -148,11 +146,11 @@ Public Class frmPaxDistributionS76
                 ' from the old values.
                 Exit Sub
             Else
-                PAXNUMBER = Total
+                PAXNUMBER = TotalNo
             End If
         End If
         ' This reads the total shown by the last Update or earlier visit, before it is replaced
-        ' with v_total further down. The 0 shown after an Update with every row empty is not
+        ' with SeatedWeight further down. The 0 shown after an Update with every row empty is not
         ' read, so the entered weight is kept.
         If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
 
@@ -168,8 +166,8 @@ Public Class frmPaxDistributionS76
         FRONTROWWEIGHT = FRONTROWWEIGHT + FRWT
         MIDDLEROWWEIGHT = MIDDLEROWWEIGHT + MRWT
         REARROWWEIGHT = REARROWWEIGHT + RRWT
-        txtTotalNo.Text = Total
-        txtTotalWeight.Text = v_total
+        txtTotalNo.Text = TotalNo
+        txtTotalWeight.Text = SeatedWeight
 
         ' A row with no passengers gets a baggage field on the baggage form. Occupied rows have
         ' theirs hidden, so only empty rows can take baggage.
@@ -223,7 +221,7 @@ Public Class frmPaxDistributionS76
         If ACTYPE = "S76A+" Then
             If TotalNo > 0 Then
                 AVWT = Int(PAXWEIGHT / TotalNo)
-                EXTRAWT = Int(PAXWEIGHT - AVWT * (TotalNo))
+                EXTRAWT = PAXWEIGHT - AVWT * TotalNo
             End If
             'allocate extra weight to single rows
             If Val(cmbFRNo.Text) = 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
@@ -266,7 +264,7 @@ Public Class frmPaxDistributionS76
         If ACTYPE = "S76C" Then
             If TotalNo > 0 Then
                 AVWT = Int(PAXWEIGHT / TotalNo)
-                EXTRAWT = Int(PAXWEIGHT - AVWT * (TotalNo))
+                EXTRAWT = PAXWEIGHT - AVWT * TotalNo
             End If
             'allocate extra weight to single rows
             If Val(cmbFRNo.Text) = 0 And Val(cmbMRNo.Text) = 0 And Val(cmbRRNo.Text) > 0 Then
@@ -306,10 +304,8 @@ Public Class frmPaxDistributionS76
             End If
 
         End If
-        Dim Total As Integer
-        Total = Val(cmbFRNo.Text) + Val(cmbMRNo.Text) + Val(cmbRRNo.Text)
-        Dim v_total As Single
-        v_total = FRWT + MRWT + RRWT
+        Dim SeatedWeight As Single
+        SeatedWeight = FRWT + MRWT + RRWT
         ' Asked again on every Update while the counts differ from PAXNUMBER. After a No,
         ' PAXNUMBER matches and the question stops.
         If Val(cmbFRNo.Text) + Val(cmbMRNo.Text) + Val(cmbRRNo.Text) = PAXNUMBER Then
@@ -329,7 +325,7 @@ Public Class frmPaxDistributionS76
                 frmEnterPaxWeightS76.Show()
                 Exit Sub
             Else
-                PAXNUMBER = Total
+                PAXNUMBER = TotalNo
                 If Val(txtTotalWeight.Text) > 0 Then PAXWEIGHT = Val(txtTotalWeight.Text)
                 PAXNOFR = Val(cmbFRNo.Text)
                 PAXNOMR = Val(cmbMRNo.Text)
@@ -345,11 +341,11 @@ Public Class frmPaxDistributionS76
         txtFRWeight.Text = FRWT
         txtMRWeight.Text = MRWT
         txtRRWeight.Text = RRWT
-        txtTotalNo.Text = Total
-        txtTotalWeight.Text = v_total
+        txtTotalNo.Text = TotalNo
+        txtTotalWeight.Text = SeatedWeight
     End Sub
 
-    Private Sub frmPaxDistributionAW139_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmPaxDistributionS76_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
     End Sub
 

@@ -444,7 +444,7 @@ Public Class frmS76CPerfInput
         FinalWeight = HOGE5APS
 
         'Add the weight benefit of the factored (half) wind speed
-        OSFactoredWindSpeed = Format(Int((OSWindSpeed * 10 + 0.5) / 10 / 2), "0")
+        OSFactoredWindSpeed = Int((OSWindSpeed * 10 + 0.5) / 10 / 2)
 
         ' Weight credit in lb by factored wind, indexed by knots 4..15; indices 0..3 are never
         ' read.
