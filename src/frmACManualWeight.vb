@@ -180,7 +180,7 @@ Public Class frmACManualWeight
 
     End Sub
 
-    Private Sub frmPilotWeight_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmACManualWeight_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

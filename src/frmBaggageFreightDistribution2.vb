@@ -473,9 +473,9 @@ Public Class frmBaggageFreightDistribution2
             RESULT1 = MsgBox(MSG1, STYLE1, TITLE1)
         End If
 
-        ' MsgBoxResult.Ok is 1. RESULT1 stays 0 when no message was shown, so this reset only
-        ' follows the over-allocation warning.
-        If RESULT1 = 1 Then
+        ' RESULT1 stays 0 when no message was shown, so this reset only follows the
+        ' over-allocation warning.
+        If RESULT1 = MsgBoxResult.Ok Then
             txtFR.Text = ""
             txtMR.Text = ""
             txtRR.Text = ""
@@ -496,9 +496,9 @@ Public Class frmBaggageFreightDistribution2
                 RESULT2 = MsgBox(MSG2, Style2, TITLE2)
             End If
 
-            ' As with RESULT1, RESULT2 is 1 only when the leftover warning was shown and
+            ' As with RESULT1, RESULT2 is Ok only when the leftover warning was shown and
             ' dismissed.
-            If RESULT2 = 1 Then
+            If RESULT2 = MsgBoxResult.Ok Then
                 txtFR.Text = ""
                 txtMR.Text = ""
                 txtRR.Text = ""

@@ -13,7 +13,7 @@ Public Class frmCGorPerfSelect
         frmACSelect.Show()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCG.Click
+    Private Sub cmdCG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCG.Click
 
         ' This form is hidden before the type is tested, so an ACTYPE other than "S76C" or "AW139"
         ' leaves no form on screen.
