@@ -25,20 +25,20 @@ Public Class frmACManualWeight
 
         Dim strMessageStringWGT As String
         Dim strMessageStringWGT2 As String
-        Dim StrResponseWGT As MsgBoxResult
-        Dim StrResponseWGT2 As MsgBoxResult
-        Dim strStyleWGT As MsgBoxStyle
-        Dim strStyleWGT2 As MsgBoxStyle
+        Dim ResponseWGT As MsgBoxResult
+        Dim ResponseWGT2 As MsgBoxResult
+        Dim StyleWGT As MsgBoxStyle
+        Dim StyleWGT2 As MsgBoxStyle
         Dim strTitleWGT As String
         Dim strTitleWGT2 As String
 
 
         Dim strMessageStringARM As String
         Dim strMessageStringARM2 As String
-        Dim StrResponseARM As MsgBoxResult
-        Dim StrResponseARM2 As MsgBoxResult
-        Dim strStyleARM As MsgBoxStyle
-        Dim strStyleARM2 As MsgBoxStyle
+        Dim ResponseARM As MsgBoxResult
+        Dim ResponseARM2 As MsgBoxResult
+        Dim StyleARM As MsgBoxStyle
+        Dim StyleARM2 As MsgBoxStyle
         Dim strTitleARM As String
         Dim strTitleARM2 As String
 
@@ -47,11 +47,11 @@ Public Class frmACManualWeight
         If txtWeight.Text = "" Then
 
             strMessageStringWGT = "No aircraft weight entered! Please enter the aircraft weight now."
-            strStyleWGT = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
+            StyleWGT = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             strTitleWGT = "Missing aircraft weight!"
-            StrResponseWGT = MsgBox(strMessageStringWGT, strStyleWGT, strTitleWGT)
+            ResponseWGT = MsgBox(strMessageStringWGT, StyleWGT, strTitleWGT)
             ' With OkOnly the reply is OK, so the box is cleared and the handler exits here.
-            If StrResponseWGT = vbOK Then
+            If ResponseWGT = vbOK Then
                 TEXTFOCUS = "WEIGHT"
                 txtWeight.Text = ""
                 txtWeight.BackColor = Color.LightGreen
@@ -67,10 +67,10 @@ Public Class frmACManualWeight
         ' range check on weight or arm.
         If ((ACTYPE = "S76A+" Or ACTYPE = "S76C") AndAlso (Val(txtWeight.Text) < 6000 Or Val(txtWeight.Text) > 9000)) Then
             strMessageStringWGT2 = "The aircraft weight you have entered seems wrong for An S76! Please re-enter the aircraft weight now."
-            strStyleWGT2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
+            StyleWGT2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             strTitleWGT2 = "Aircraft weight error!"
-            StrResponseWGT2 = MsgBox(strMessageStringWGT2, strStyleWGT2, strTitleWGT2)
-            If StrResponseWGT2 = vbOK Then
+            ResponseWGT2 = MsgBox(strMessageStringWGT2, StyleWGT2, strTitleWGT2)
+            If ResponseWGT2 = vbOK Then
                 TEXTFOCUS = "WEIGHT"
                 txtWeight.Text = ""
                 txtWeight.BackColor = Color.LightGreen
@@ -81,10 +81,10 @@ Public Class frmACManualWeight
 
         If (ACTYPE = "AW139" AndAlso (Val(txtWeight.Text) < 3500 Or Val(txtWeight.Text) > 5500)) Then
             strMessageStringWGT2 = "The aircraft weight you have entered seems wrong for an AW139! Please re-enter the aircraft weight now."
-            strStyleWGT2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
+            StyleWGT2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             strTitleWGT2 = "Aircraft weight error!"
-            StrResponseWGT2 = MsgBox(strMessageStringWGT2, strStyleWGT2, strTitleWGT2)
-            If StrResponseWGT2 = vbOK Then
+            ResponseWGT2 = MsgBox(strMessageStringWGT2, StyleWGT2, strTitleWGT2)
+            If ResponseWGT2 = vbOK Then
                 TEXTFOCUS = "WEIGHT"
                 txtWeight.Text = ""
                 txtWeight.BackColor = Color.LightGreen
@@ -99,10 +99,10 @@ Public Class frmACManualWeight
         ' check below.
         If ((ACTYPE = "S76A+" Or ACTYPE = "S76C") AndAlso txtArm.Text <> "" AndAlso (Val(txtArm.Text) < 170 Or Val(txtArm.Text) > 250)) Then
             strMessageStringARM2 = "The arm you have entered seems wrong for an S76! Please re-enter the arm now."
-            strStyleARM2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
+            StyleARM2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             strTitleARM2 = "Aircraft arm error!"
-            StrResponseARM2 = MsgBox(strMessageStringARM2, strStyleARM2, strTitleARM2)
-            If StrResponseARM2 = vbOK Then
+            ResponseARM2 = MsgBox(strMessageStringARM2, StyleARM2, strTitleARM2)
+            If ResponseARM2 = vbOK Then
                 ' Keypad input moves to the arm box, and the weight already entered is kept.
                 TEXTFOCUS = "ARM"
                 txtArm.Text = ""
@@ -114,10 +114,10 @@ Public Class frmACManualWeight
 
         If (ACTYPE = "AW139" AndAlso txtArm.Text <> "" AndAlso (Val(txtArm.Text) < 4 Or Val(txtArm.Text) > 6)) Then
             strMessageStringARM2 = "The arm you have entered seems wrong for An AW139! Please re-enter the arm now."
-            strStyleARM2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
+            StyleARM2 = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             strTitleARM2 = "Aircraft arm error!"
-            StrResponseARM2 = MsgBox(strMessageStringARM2, strStyleARM2, strTitleARM2)
-            If StrResponseARM2 = vbOK Then
+            ResponseARM2 = MsgBox(strMessageStringARM2, StyleARM2, strTitleARM2)
+            If ResponseARM2 = vbOK Then
                 TEXTFOCUS = "ARM"
                 txtArm.Text = ""
                 txtArm.BackColor = Color.LightGreen
@@ -129,11 +129,11 @@ Public Class frmACManualWeight
         If txtArm.Text = "" Then
 
             strMessageStringARM = "No ARM entered! Please enter the aircraft arm now."
-            strStyleARM = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
+            StyleARM = MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation
             strTitleARM = "Missing aircraft arm!"
 
-            StrResponseARM = MsgBox(strMessageStringARM, strStyleARM, strTitleARM)
-            If StrResponseARM = vbOK Then
+            ResponseARM = MsgBox(strMessageStringARM, StyleARM, strTitleARM)
+            If ResponseARM = vbOK Then
                 TEXTFOCUS = "ARM"
                 txtArm.Text = ""
                 txtArm.BackColor = Color.LightGreen

@@ -21,7 +21,6 @@ Public Class frmAW139PerfInput
         Dim ERROR_COUNT As Integer
         Dim TAKEOFFWEIGHT As Double
         Dim ADJUSTED_TAKEOFFWEIGHT As Double
-        Dim QFE_in_HG As Double
         Dim M As Double
         Dim N As Double
         Dim A As Double
@@ -144,7 +143,6 @@ Public Class frmAW139PerfInput
         ' 29 ft for each hPa below 1013. QFE 1000 gives +377 ft. The accepted range gives +2001 ft
         ' at 944 and -1363 ft at 1060.
         PressureAlt = (1013 - QFEHPA) * 29 'Pressure altitude in feet
-        QFE_in_HG = (Val(txtOSQFE.Text)) / 33.8653
         Dim TotalISAC As Double
         ' The lapse is 0.0019812 degrees per ft, which is 1.98 per 1000 ft, taken from 15 degrees
         ' at zero pressure altitude. Format "####" rounds to whole degrees and the string is
